@@ -6,12 +6,17 @@ Public Class Form1Tests
 
     Private Shared ReadOnly Closing As String = "Rated by the DSUnitCalculator"
 
-    ' Shows a Form1, lets fill type the unit counts, clicks Rechne and returns the rating text.
+    ' Shows a Form1, lets fill type the unit counts and clicks Rechne.
+    Private Shared Function Calculated(ByVal fill As Action(Of Form1)) As Form1
+        Dim f As New Form1
+        f.Show()
+        fill(f)
+        f.Calculate.PerformClick()
+        Return f
+    End Function
+
     Private Shared Function Rating(ByVal fill As Action(Of Form1)) As String
-        Using f As New Form1
-            f.Show()
-            fill(f)
-            f.Calculate.PerformClick()
+        Using f = Calculated(fill)
             Return f.TRating.Text
         End Using
     End Function
@@ -29,12 +34,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Rechne_FillsTotalsBuildTimesAndRating()
-        Using f As New Form1
-            f.Show()
-            f.TUnitSpear.Text = "100"
-            f.TUnitLight.Text = "10"
-            f.Calculate.PerformClick()
-
+        Using f = Calculated(Sub(x)
+                                 x.TUnitSpear.Text = "100"
+                                 x.TUnitLight.Text = "10"
+                             End Sub)
             Assert.Equal({"140", "6250", "4000", "3500", "2300", "1800", "2300", "4900", "3300"},
                          {f.TCostPeople.Text, f.TCostWood.Text, f.TCostStone.Text, f.TCostIron.Text,
                           f.TAtt.Text, f.TDef.Text, f.TADef.Text, f.TCDef.Text, f.TCarry.Text})
@@ -50,12 +53,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Rechne_PutsZeroIntoAnEmptyBox()
-        Using f As New Form1
-            f.Show()
-            f.TUnitSword.Text = ""
-            f.TUnitSpear.Text = "7"
-            f.Calculate.PerformClick()
-
+        Using f = Calculated(Sub(x)
+                                 x.TUnitSword.Text = ""
+                                 x.TUnitSpear.Text = "7"
+                             End Sub)
             Assert.Equal("0", f.TUnitSword.Text)
             Assert.Equal("7", f.TCostPeople.Text)
         End Using
@@ -126,11 +127,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Workshop_TimesRamsAtStage15OutsideTheBuildTimeRating()
-        Using f As New Form1
-            f.Show()
-            f.TUnitRam.Text = "10"
-            f.Calculate.PerformClick()
-
+        Using f = Calculated(Sub(x) x.TUnitRam.Text = "10")
             Assert.Equal("00:03:42:30 (dd:hh:mm:ss)", f.TBuildTime3.Text)
             Assert.DoesNotContain("Bauzeitbewertung", f.TRating.Text)
         End Using
@@ -138,11 +135,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BuildTime_SplitsDaysOffAbove36Hours()
-        Using f As New Form1
-            f.Show()
-            f.TUnitSpear.Text = "1000"
-            f.Calculate.PerformClick()
-
+        Using f = Calculated(Sub(x) x.TUnitSpear.Text = "1000")
             Assert.Equal("01:20:10:00 (dd:hh:mm:ss)", f.TBuildTime1.Text)
         End Using
     End Sub
