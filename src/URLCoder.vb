@@ -49,7 +49,7 @@ Module URLCoder
 
         CurChr = 1
 
-        ' The test is >= because a "%" near the end moves the position past the last character.
+        ' The loop stops after the last character.
         Do Until CurChr - 1 >= Len(StringToDecode)
             Select Case Mid(StringToDecode, CurChr, 1)
                 ' "+" always decodes to a space, so either space form from URLEncode reads back
@@ -57,10 +57,15 @@ Module URLCoder
                 Case "+"
                     TempAns = TempAns & " "
                 Case "%"
-                    TempAns = TempAns & _
-                            Chr(Val("&h" & Mid(StringToDecode, CurChr + 1, 2)))
-                    ' This skips the two hex digits just read, so "%41" gives "A".
-                    CurChr = CurChr + 2
+                    ' Only a "%" with two hex digits after it is decoded; any other "%" stays.
+                    If Mid(StringToDecode, CurChr + 1, 2) Like "[0-9A-Fa-f][0-9A-Fa-f]" Then
+                        TempAns = TempAns & _
+                                Chr(Val("&h" & Mid(StringToDecode, CurChr + 1, 2)))
+                        ' This skips the two hex digits just read, so "%41" gives "A".
+                        CurChr = CurChr + 2
+                    Else
+                        TempAns = TempAns & "%"
+                    End If
                 Case Else
                     TempAns = TempAns & Mid(StringToDecode, CurChr, 1)
             End Select
