@@ -285,12 +285,11 @@ Public Class Form1
     ''' are converted at run time.
     ''' </summary>
     Private Function CalcBuildTime(ByVal time, ByVal stage)
-        Dim Valer1 As Double = 0.665
-        Dim Valer2 As Double = 0.94355
-        Dim R As Double = Valer1 * Valer2 ^ stage
+        Dim BaseFactor As Double = 0.665
+        Dim StageFactor As Double = 0.94355
+        Dim R As Double = BaseFactor * StageFactor ^ stage
 
-        Dim tmp As Double = Math.Round(R * time)
-        CalcBuildTime = tmp
+        CalcBuildTime = Math.Round(R * time)
     End Function
 
     ''' <summary>
