@@ -35,7 +35,7 @@ Public Class Form1
         ' The rating is built by appending, so it has to start empty on every click.
         TRating.Text = ""
 
-        Dim Baut As Long = 0
+        Dim Kaserne As Long = 0
         Dim Stall As Long = 0
 
         Dim T_Spear As Long = TUnitSpear.Text
@@ -192,42 +192,42 @@ Public Class Form1
         CCarry = CCarry + (T_Snob * UnitStats.carry("snob"))
         TCarry.Text = CCarry
 
-        ' BuildTime1 is reused for all three buildings. Baut and Stall copy it before each reset,
+        ' BuildTime is reused for all three buildings. Kaserne and Stall copy it before each reset,
         ' so those copies must stay ahead of the resets.
-        Dim BuildTime1 As Long = 0
+        Dim BuildTime As Long = 0
         ' Stage 25 matches the barracks caption. The per-unit time is rounded before it is
         ' multiplied by the count.
-        BuildTime1 = BuildTime1 + (T_Spear * CalcBuildTime(UnitStats.build_time("spear"), 25))
-        BuildTime1 = BuildTime1 + (T_Sword * CalcBuildTime(UnitStats.build_time("sword"), 25))
-        BuildTime1 = BuildTime1 + (T_Axe * CalcBuildTime(UnitStats.build_time("axe"), 25))
-        BuildTime1 = BuildTime1 + (T_Archer * CalcBuildTime(UnitStats.build_time("archer"), 25))
-        Baut = BuildTime1
-        TBuildTime1.Text = FormatTime(BuildTime1) & " (dd:hh:mm:ss)"
+        BuildTime = BuildTime + (T_Spear * CalcBuildTime(UnitStats.build_time("spear"), 25))
+        BuildTime = BuildTime + (T_Sword * CalcBuildTime(UnitStats.build_time("sword"), 25))
+        BuildTime = BuildTime + (T_Axe * CalcBuildTime(UnitStats.build_time("axe"), 25))
+        BuildTime = BuildTime + (T_Archer * CalcBuildTime(UnitStats.build_time("archer"), 25))
+        Kaserne = BuildTime
+        TBuildTime1.Text = FormatTime(BuildTime) & " (dd:hh:mm:ss)"
 
-        BuildTime1 = 0
+        BuildTime = 0
         ' Stable units use stage 20, matching the stable caption.
-        BuildTime1 = BuildTime1 + (T_Scout * CalcBuildTime(UnitStats.build_time("spy"), 20))
-        BuildTime1 = BuildTime1 + (T_LKav * CalcBuildTime(UnitStats.build_time("light"), 20))
-        BuildTime1 = BuildTime1 + (T_SKav * CalcBuildTime(UnitStats.build_time("marcher"), 20))
-        BuildTime1 = BuildTime1 + (T_HKav * CalcBuildTime(UnitStats.build_time("heavy"), 20))
-        Stall = BuildTime1
-        TBuildTime2.Text = FormatTime(BuildTime1) & " (dd:hh:mm:ss)"
+        BuildTime = BuildTime + (T_Scout * CalcBuildTime(UnitStats.build_time("spy"), 20))
+        BuildTime = BuildTime + (T_LKav * CalcBuildTime(UnitStats.build_time("light"), 20))
+        BuildTime = BuildTime + (T_SKav * CalcBuildTime(UnitStats.build_time("marcher"), 20))
+        BuildTime = BuildTime + (T_HKav * CalcBuildTime(UnitStats.build_time("heavy"), 20))
+        Stall = BuildTime
+        TBuildTime2.Text = FormatTime(BuildTime) & " (dd:hh:mm:ss)"
 
-        BuildTime1 = 0
+        BuildTime = 0
         ' Workshop time at stage 15 is shown but left out of WorkTime, so it never affects the
         ' build-time rating.
-        BuildTime1 = BuildTime1 + (T_Ram * CalcBuildTime(UnitStats.build_time("ram"), 15))
-        BuildTime1 = BuildTime1 + (T_Cat * CalcBuildTime(UnitStats.build_time("catapult"), 15))
-        TBuildTime3.Text = FormatTime(BuildTime1) & " (dd:hh:mm:ss)"
+        BuildTime = BuildTime + (T_Ram * CalcBuildTime(UnitStats.build_time("ram"), 15))
+        BuildTime = BuildTime + (T_Cat * CalcBuildTime(UnitStats.build_time("catapult"), 15))
+        TBuildTime3.Text = FormatTime(BuildTime) & " (dd:hh:mm:ss)"
 
         ' Only barracks and stable are compared. With two parts at most one share can exceed 55 %,
         ' and anything from 45 % to 55 % counts as balanced. Example: 6000 s barracks and 4000 s
         ' stable gives 60 %, so the barracks is flagged. The zero check keeps the division from
         ' running when no such units are entered.
-        Dim WorkTime As Long = Baut + Stall
+        Dim WorkTime As Long = Kaserne + Stall
         If Not WorkTime = 0 Then
             TRating.Text = TRating.Text & "Bauzeitbewertung: " & vbNewLine
-            If (Baut / WorkTime * 100) > 55 Then
+            If (Kaserne / WorkTime * 100) > 55 Then
                 TRating.Text = TRating.Text & "Kaserne baut zu lange!"
             ElseIf (Stall / WorkTime * 100) > 55 Then
                 TRating.Text = TRating.Text & "Stall baut zu lange!"
